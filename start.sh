@@ -14,5 +14,5 @@ cd src/bin/Debug/net48
 if [ -n "${DISPLAY:-}" ]; then
     mono AreaCodeWorldDesktop.exe
 else
-    xvfb-run -a -s "-screen 0 1280x1024x24" sh -c "openbox >/dev/null 2>&1 & mono AreaCodeWorldDesktop.exe"
+    xvfb-run -a -s "-screen 0 1280x1024x24" mono AreaCodeWorldDesktop.exe
 fi

@@ -139,6 +139,8 @@ Partial Public Class frmAreaCodeWorld
                 Dim FreeLicenseForm As New frmFreeLicense
                 FreeLicenseForm.Owner = Me
                 FreeLicenseForm.ShowDialog(Me)
+                ' Under Mono, Activated does not reliably follow the dialog's closing: show the key now.
+                CheckPanel()
                 FreeLicenseForm = Nothing
             Case "Subscribe"
                 System.Diagnostics.Process.Start("http://www.symeza.com/subscribe.aspx?packageid=5&license=" & License_Key)

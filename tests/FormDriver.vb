@@ -49,14 +49,6 @@ Public Class FormDriver
         Raise("ToolBar1_ButtonClick", New ToolBarButtonClickEventArgs(Button))
     End Sub
 
-    ' Lets the form handle what the window manager sends it, such as its activation.
-    Public Sub Pump()
-        For Turn As Integer = 1 To 20
-            Application.DoEvents()
-            Threading.Thread.Sleep(25)
-        Next
-    End Sub
-
     Public Function SavedKey() As String
         Using Settings As New DataSet
             Settings.ReadXml(IO.Path.Combine(Folder, "Settings.xml"))

@@ -11,7 +11,6 @@ Public Class ToolbarTests
                                        End Sub)
 
             Driver.ClickToolBar(Form.btnFreeLicense)
-            Driver.Pump()
 
             Assert.Empty(Driver.Messages)
             Assert.Equal("07FREEKEY001", License_Key)
