@@ -91,6 +91,7 @@ Public Class FormDriver
     Public Sub Dispose() Implements IDisposable.Dispose
         Watcher.Dispose()
         If Form IsNot Nothing Then Form.Dispose()
+        IO.Directory.Delete(Folder, True)
     End Sub
 
 End Class
