@@ -14,7 +14,7 @@ Partial Public Class frmFreeLicense
             Exit Sub
         End If
 
-        ' The key is stored as given; the lookup checks its format. The main form's Activated
+        ' The key is stored as given; the lookup checks its format. The main form
         ' shows it once this dialog closes.
         License_Key = txtLicenseKey.Text
         SaveSetting()

@@ -1,4 +1,4 @@
-' Issue 2: the form's Load, CheckPanel and Clear.
+' The form's Load, CheckPanel and Clear.
 Public Class LoadTests
 
     Const Key As String = "07LOADKEY123"

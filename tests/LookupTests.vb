@@ -1,4 +1,4 @@
-' Issue 3: btnProcess_Click's checks and Process(), answered by the tests' own fake service.
+' btnProcess_Click's checks and Process(), answered by the tests' own fake service.
 Public Class LookupTests
 
     Const Key As String = "07LOOKUPKEY1"

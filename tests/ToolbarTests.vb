@@ -1,4 +1,4 @@
-' Issue 4: the toolbar's Free License, About and Exit.
+' The toolbar's Free License, About and Exit.
 Public Class ToolbarTests
 
     <Fact>
